@@ -20,7 +20,7 @@ Public Class RealmWindow
         InitializeComponent()
 
         realmlistlocation = _realmlistlocation
-
+        serverlistfile = realmlistlocation & fileName
 
         ShowRealmlist(fileName)
 
@@ -33,6 +33,8 @@ Public Class RealmWindow
         End If
     End Sub
     Private Realms() As realm
+    ' The server file the window was opened on; btnAddRealm_Click appends new servers to it.
+    Private serverlistfile As String = ""
 
     Private Sub ShowRealmlist(ByVal filename As String)
         If Not Directory.Exists(realmlistlocation) Then
@@ -140,7 +142,20 @@ Public Class RealmWindow
         btnAddRealm.ImageIndex = 0
     End Sub
 
+    ''' <summary>
+    ''' A server added with OK is listed and appended to the server file as name, address and patch
+    ''' address, so it is listed again next time. Cancel adds nothing.
+    ''' </summary>
     Public Sub btnAddRealm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddRealm.Click
-
+        Dim w As New AddRealmWindow
+        If w.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            Dim r As realm = w.newrealm
+            Array.Resize(Realms, lstRealmList.Items.Count + 1)
+            Realms(Realms.Length - 1) = r
+            lstRealmList.Items.Add(r.Name)
+            Dim sw As New StreamWriter(serverlistfile, True, System.Text.Encoding.GetEncoding("gb2312"))
+            sw.WriteLine(r.Name & " " & r.RealmAddress & " " & r.PatchAddress)
+            sw.Close()
+        End If
     End Sub
 End Class

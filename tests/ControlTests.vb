@@ -98,12 +98,13 @@ Public Class ControlTests
 
     <Fact>
     Public Sub AltWindow_ShowsTitleAndTextAndItsButtonsEndShowDialogWithTheirResult()
-        For Each button As String In {"btnOk", "btnCancel"}
+        Dim results As New Dictionary(Of String, DialogResult) From {{"btnOk", DialogResult.OK}, {"btnCancel", DialogResult.Cancel}}
+        For Each button As String In results.Keys
             Using w As New AltWindow("Title", "Some text")
                 Assert.Equal("Title", Find(Of Label)(w, "label1").Text)
                 Assert.Equal("Some text", Find(Of Label)(w, "label2").Text)
                 Answer(Of AltWindow)(Sub(a) Find(Of Button)(a, button).PerformClick())
-                Assert.Equal(Find(Of Button)(w, button).DialogResult, w.ShowDialog())
+                Assert.Equal(results(button), w.ShowDialog())
             End Using
         Next
     End Sub

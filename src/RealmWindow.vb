@@ -52,6 +52,8 @@ Public Class RealmWindow
         Dim counter As Integer = 0
         While Not fs.EndOfStream
             Dim thisline As String = fs.ReadLine
+            ' A blank line, or a line with no space and so no address, lists no server.
+            If thisline.IndexOf(" ") < 0 Then Continue While
             ' Realms and the list box are filled in the same order, so a list index is also a
             ' Realms index.
             Array.Resize(Realms, counter + 1)

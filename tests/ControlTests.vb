@@ -111,7 +111,7 @@ Public Class ControlTests
 
     <Fact>
     Public Sub RealmWindow_ListsServersWritesTheFirstSelectionRewritesAndClearRemoves()
-        Dim game As String = NewGameFolder("甲服 1.1.1.1", "乙服 2.2.2.2 http://patch/")
+        Dim game As String = NewGameFolder("甲服 1.1.1.1", "", "无地址", "乙服 2.2.2.2 http://patch/")
         Using w As New RealmWindow(game, "realms.txt")
             Dim list As ListBox = Find(Of ListBox)(w, "lstRealmList")
             Assert.Equal(New Object() {"甲服", "乙服"}, list.Items.Cast(Of Object)().ToArray())

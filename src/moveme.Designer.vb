@@ -2,7 +2,7 @@
 Partial Class moveme
     Inherits System.Windows.Forms.UserControl
 
-    'UserControl esiasaa kohteen tyhjensemaan. Liita kaikki puhdistus tahan.
+    'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
@@ -16,8 +16,8 @@ Partial Class moveme
 
     Private components As System.ComponentModel.Container
 
-    ' Vaaditaan Windows Form Designer esitila tarvitta alueelta luoda kulutettaja avulla.
-    'Ei vlittmsti muuttaa kytttjille koodin editor.
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.SuspendLayout()

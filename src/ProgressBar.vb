@@ -1,6 +1,6 @@
 Public Class ProgressBar
     Private max As Integer = 100
-    Private P As Double
+    Private percent As Double
     Private min As Integer
     Private bc As Color
 
@@ -8,10 +8,10 @@ Public Class ProgressBar
     ''' Value is a percent of the full width; Maximum plays no part. With Value 50 on a 594 px wide
     ''' bar the strip is 297 px, and Convert.ToInt32 rounds to the nearest pixel.
     ''' </summary>
-    Private Sub UpdateProgessSize()
-        Dim myProgress As Double = P / 100
+    Private Sub UpdateProgressSize()
+        Dim myProgress As Double = percent / 100
         Dim realProgressSize As Double = myProgress * Me.ClientRectangle.Width
-        picProgress.Size() = New Size(Convert.ToInt32(realProgressSize), Me.ClientRectangle.Height())
+        picProgress.Size = New Size(Convert.ToInt32(realProgressSize), Me.ClientRectangle.Height)
     End Sub
 
     ''' <summary>
@@ -19,11 +19,11 @@ Public Class ProgressBar
     ''' drawn.
     ''' </summary>
     Public Sub PictureProgressBar_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        UpdateProgessSize()
+        UpdateProgressSize()
     End Sub
 
     Public Sub PictureProgressBar_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
-        UpdateProgessSize()
+        UpdateProgressSize()
     End Sub
 
     Public Property BarColor As Color
@@ -49,12 +49,12 @@ Public Class ProgressBar
 
     Public Property Value As Double
         Get
-            Return P
+            Return percent
         End Get
         Set(ByVal newValue As Double)
             ' Values outside 0 to 100 are ignored and the previous value stays.
             If newValue >= 0 AndAlso newValue <= 100 Then
-                P = newValue
+                percent = newValue
                 Me.Invalidate()
             End If
         End Set
@@ -69,8 +69,8 @@ Public Class ProgressBar
                 min = value
             End If
             max = value
-            If P > max Then
-                P = max
+            If percent > max Then
+                percent = max
             End If
             Me.Invalidate()
         End Set

@@ -47,11 +47,11 @@ Public Class RealmWindow
         End If
         ' Each line is read as gb2312 text in the form name, space, address. Anything after a
         ' second space is ignored, so a name cannot contain spaces.
-        Dim fs As New StreamReader(realmlistlocation & filename, System.Text.Encoding.GetEncoding("gb2312"))
+        Dim sr As New StreamReader(realmlistlocation & filename, System.Text.Encoding.GetEncoding("gb2312"))
 
         Dim counter As Integer = 0
-        While Not fs.EndOfStream
-            Dim thisline As String = fs.ReadLine
+        While Not sr.EndOfStream
+            Dim thisline As String = sr.ReadLine
             ' A blank line, or a line with no space and so no address, lists no server.
             If thisline.IndexOf(" ") < 0 Then Continue While
             ' Realms and the list box are filled in the same order, so a list index is also a
@@ -64,7 +64,7 @@ Public Class RealmWindow
             lstRealmList.Items.Add(r.Name)
             counter += 1
         End While
-        fs.Close()
+        sr.Close()
     End Sub
 
     Private Sub SetRealm(ByVal realm As realm, ByVal RealmlistFileLocation As String)
@@ -75,8 +75,7 @@ Public Class RealmWindow
 
         ' A language folder that doesn't exist is skipped, not created. An existing file is
         ' overwritten, not appended to.
-        If Not Directory.Exists(folderstring) Then
-        Else
+        If Directory.Exists(folderstring) Then
             Dim s As New StreamWriter(RealmlistFileLocation, False)
             s.WriteLine("set realmlist " & realm.RealmAddress)
             s.Close()
@@ -104,11 +103,8 @@ Public Class RealmWindow
             Dim lastslashposition As Integer = l.LastIndexOf("\")
             Dim folderstring As String = l.Substring(0, lastslashposition)
 
-            If Not Directory.Exists(folderstring) Then
-
-            Else
+            If Directory.Exists(folderstring) Then
                 File.Delete(l)
-
             End If
         Next
     End Sub
